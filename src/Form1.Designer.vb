@@ -54,7 +54,7 @@ Partial Class Form1
         Me.CategoryNameDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.DescriptionDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.PictureDataGridViewImageColumn = New System.Windows.Forms.DataGridViewImageColumn()
-        Me.MetroGrid = New MetroFramework.Controls.MetroLabel()
+        Me.MetroLabel7 = New MetroFramework.Controls.MetroLabel()
         CType(Me.MetroGrid1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.NorthwindDataSet, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.CategoriesBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -354,14 +354,14 @@ Partial Class Form1
         Me.PictureDataGridViewImageColumn.HeaderText = "Picture"
         Me.PictureDataGridViewImageColumn.Name = "PictureDataGridViewImageColumn"
         '
-        'MetroGrid
+        'MetroLabel7
         '
-        Me.MetroGrid.AutoSize = True
-        Me.MetroGrid.Location = New System.Drawing.Point(657, 198)
-        Me.MetroGrid.Name = "MetroGrid"
-        Me.MetroGrid.Size = New System.Drawing.Size(101, 19)
-        Me.MetroGrid.TabIndex = 14
-        Me.MetroGrid.Text = "MetroDateTime"
+        Me.MetroLabel7.AutoSize = True
+        Me.MetroLabel7.Location = New System.Drawing.Point(657, 198)
+        Me.MetroLabel7.Name = "MetroLabel7"
+        Me.MetroLabel7.Size = New System.Drawing.Size(101, 19)
+        Me.MetroLabel7.TabIndex = 14
+        Me.MetroLabel7.Text = "MetroDateTime"
         '
         'Form1
         '
@@ -369,7 +369,7 @@ Partial Class Form1
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(1045, 598)
         Me.Controls.Add(Me.MetroGrid1)
-        Me.Controls.Add(Me.MetroGrid)
+        Me.Controls.Add(Me.MetroLabel7)
         Me.Controls.Add(Me.MetroLabel6)
         Me.Controls.Add(Me.MetroLabel5)
         Me.Controls.Add(Me.MetroLabel4)
@@ -430,6 +430,6 @@ Partial Class Form1
     Friend WithEvents CategoryNameDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents DescriptionDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents PictureDataGridViewImageColumn As System.Windows.Forms.DataGridViewImageColumn
-    Friend WithEvents MetroGrid As MetroFramework.Controls.MetroLabel
+    Friend WithEvents MetroLabel7 As MetroFramework.Controls.MetroLabel
 
 End Class
