@@ -9,12 +9,14 @@ CREATE TABLE "Categories" (
     "Picture" bytea NULL
 );
 
-INSERT INTO "Categories" ("CategoryName", "Description", "Picture") VALUES
-    ('Beverages', 'Soft drinks, coffees, teas, beers, and ales', decode('iVBORw0KGgoAAAANSUhEUgAAAAEAAAABCAAAAAA6fptVAAAACklEQVR42mP4DwABAQEAHLCMmQAAAABJRU5ErkJggg==', 'base64')),
-    ('Condiments', 'Sweet and savory sauces, relishes, spreads, and seasonings', decode('iVBORw0KGgoAAAANSUhEUgAAAAEAAAABCAAAAAA6fptVAAAACklEQVR42mP4DwABAQEAHLCMmQAAAABJRU5ErkJggg==', 'base64')),
-    ('Confections', 'Desserts, candies, and sweet breads', decode('iVBORw0KGgoAAAANSUhEUgAAAAEAAAABCAAAAAA6fptVAAAACklEQVR42mP4DwABAQEAHLCMmQAAAABJRU5ErkJggg==', 'base64')),
-    ('Dairy Products', 'Cheeses', decode('iVBORw0KGgoAAAANSUhEUgAAAAEAAAABCAAAAAA6fptVAAAACklEQVR42mP4DwABAQEAHLCMmQAAAABJRU5ErkJggg==', 'base64')),
-    ('Grains/Cereals', 'Breads, crackers, pasta, and cereal', decode('iVBORw0KGgoAAAANSUhEUgAAAAEAAAABCAAAAAA6fptVAAAACklEQVR42mP4DwABAQEAHLCMmQAAAABJRU5ErkJggg==', 'base64')),
-    ('Meat/Poultry', 'Prepared meats', decode('iVBORw0KGgoAAAANSUhEUgAAAAEAAAABCAAAAAA6fptVAAAACklEQVR42mP4DwABAQEAHLCMmQAAAABJRU5ErkJggg==', 'base64')),
-    ('Produce', 'Dried fruit and bean curd', decode('iVBORw0KGgoAAAANSUhEUgAAAAEAAAABCAAAAAA6fptVAAAACklEQVR42mP4DwABAQEAHLCMmQAAAABJRU5ErkJggg==', 'base64')),
-    ('Seafood', 'Seaweed and fish', decode('iVBORw0KGgoAAAANSUhEUgAAAAEAAAABCAAAAAA6fptVAAAACklEQVR42mP4DwABAQEAHLCMmQAAAABJRU5ErkJggg==', 'base64'));
+INSERT INTO "Categories" ("CategoryName", "Description") VALUES
+    ('Beverages', 'Soft drinks, coffees, teas, beers, and ales'),
+    ('Condiments', 'Sweet and savory sauces, relishes, spreads, and seasonings'),
+    ('Confections', 'Desserts, candies, and sweet breads'),
+    ('Dairy Products', 'Cheeses'),
+    ('Grains/Cereals', 'Breads, crackers, pasta, and cereal'),
+    ('Meat/Poultry', 'Prepared meats'),
+    ('Produce', 'Dried fruit and bean curd'),
+    ('Seafood', 'Seaweed and fish');
+
+UPDATE "Categories" SET "Picture" = decode('iVBORw0KGgoAAAANSUhEUgAAAAEAAAABCAAAAAA6fptVAAAACklEQVR42mP4DwABAQEAHLCMmQAAAABJRU5ErkJggg==', 'base64');
